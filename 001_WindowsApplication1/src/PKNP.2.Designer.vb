@@ -1,0 +1,57 @@
+Partial Class PKNP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TxtPrijmeni1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtRC1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtUlice2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtDalsiPrijmeni2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCP2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPSC2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtRodnePrijmeni2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtUlice3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCP3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPSC3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtUlice4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCp4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPSC4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtUvazek4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtIC4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtVariabilniSymbol4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtNazev As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCp6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPSC5 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtUlice6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtNazev6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtCizozemskeCisloPoj6 As System.Windows.Forms.TextBox
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents TxtJmeno1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtTitul1 As System.Windows.Forms.TextBox
+    Friend WithEvents CmbPohlavi2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStat4 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStat6 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStatObcan As System.Windows.Forms.ComboBox
+    Friend WithEvents CmBRodStav2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStat2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStatIC4 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbDruhDuchodu5 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbStat3 As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtRodStav2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtPocetDeti As System.Windows.Forms.TextBox
+    Friend WithEvents TxtDruhCinnosti4 As System.Windows.Forms.TextBox
+    Friend WithEvents CmbDCinnosti4 As System.Windows.Forms.ComboBox
+    Friend WithEvents TxtPohlavi As System.Windows.Forms.TextBox
+    Friend WithEvents TxtDruhDuchodu As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents DtmVstupDoZ As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DtmUkonceniZ As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DtpNarozeni As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CmbMesto As System.Windows.Forms.ComboBox
+    Friend WithEvents CityBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CmbMesto2 As System.Windows.Forms.ComboBox
+End Class
