@@ -18,7 +18,7 @@ Partial Public Class PKNP
         ' branches matters.
         For i = 0 To 1
             If element Is Nothing Then
-                URL = "https://bezpecne.dev.gov.cz/submission"
+                URL = My.Settings.SubmissionURL
                 ' XElement.Parse throws if the reply is not well-formed XML.
                 element = XElement.Parse(functions.send(URL, doc), LoadOptions.SetBaseUri)
                 Vypis.ListView1.Items.Add("Posílání zprávy")

@@ -5,6 +5,20 @@ Option Explicit On
 Namespace My
 
     Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = false
+            Me.EnableVisualStyles = true
+            Me.SaveMySettingsOnExit = true
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApplication1.Main
+        End Sub
     End Class
 End Namespace
 
@@ -73,6 +87,15 @@ Namespace My
         Public ReadOnly Property GALNEVEXConnectionString3() As String
             Get
                 Return CType(Me("GALNEVEXConnectionString3"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://bezpecne.dev.gov.cz/submission")>  _
+        Public ReadOnly Property SubmissionURL() As String
+            Get
+                Return CType(Me("SubmissionURL"),String)
             End Get
         End Property
     End Class
