@@ -123,7 +123,6 @@ Partial Class Add_city
         '
         Me.ZippCodesBindingSource.DataMember = "ZippCodes"
         Me.ZippCodesBindingSource.DataSource = Me.BradeDex
-        Me.ZippCodesBindingSource.Sort = "ZippCode"
         '
         'BradeDex
         '
@@ -230,6 +229,7 @@ Partial Class Add_city
         CType(Me.ZippCodesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BradeDex, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.StatesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ZippCodesBindingSource.Sort = "ZippCode"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

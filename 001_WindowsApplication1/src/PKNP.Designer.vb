@@ -521,7 +521,6 @@ Partial Class PKNP
         '
         Me.StatesBindingSource2.DataMember = "States"
         Me.StatesBindingSource2.DataSource = Me.BradeDex
-        Me.StatesBindingSource2.Sort = "State"
         '
         'CmbStat6
         '
@@ -541,7 +540,6 @@ Partial Class PKNP
         '
         Me.StatesBindingSource5.DataMember = "States"
         Me.StatesBindingSource5.DataSource = Me.BradeDex
-        Me.StatesBindingSource5.Sort = "State"
         '
         'CmbStatObcan
         '
@@ -559,7 +557,6 @@ Partial Class PKNP
         '
         Me.StatesBindingSource1.DataMember = "States"
         Me.StatesBindingSource1.DataSource = Me.BradeDex
-        Me.StatesBindingSource1.Sort = "State"
         '
         'CmBRodStav2
         '
@@ -596,7 +593,6 @@ Partial Class PKNP
         '
         Me.StatesBindingSource.DataMember = "States"
         Me.StatesBindingSource.DataSource = Me.BradeDex
-        Me.StatesBindingSource.Sort = "State"
         '
         'CmbStatIC4
         '
@@ -614,7 +610,6 @@ Partial Class PKNP
         '
         Me.StatesBindingSource3.DataMember = "States"
         Me.StatesBindingSource3.DataSource = Me.BradeDex
-        Me.StatesBindingSource3.Sort = "State"
         '
         'CmbDruhDuchodu5
         '
@@ -655,7 +650,6 @@ Partial Class PKNP
         '
         Me.StatesBindingSource4.DataMember = "States"
         Me.StatesBindingSource4.DataSource = Me.BradeDex
-        Me.StatesBindingSource4.Sort = "State"
         '
         'TxtRodStav2
         '
@@ -756,7 +750,6 @@ Partial Class PKNP
         '
         Me.CitiesBindingSource.DataMember = "Cities"
         Me.CitiesBindingSource.DataSource = Me.BradeDex
-        Me.CitiesBindingSource.Sort = "City"
         '
         'DtmVstupDoZ
         '
@@ -822,7 +815,6 @@ Partial Class PKNP
         '
         Me.CitiesBindingSource2.DataMember = "Cities"
         Me.CitiesBindingSource2.DataSource = Me.BradeDex
-        Me.CitiesBindingSource2.Sort = "City"
         '
         'CmbMesto3
         '
@@ -840,7 +832,6 @@ Partial Class PKNP
         '
         Me.CitiesBindingSource3.DataMember = "Cities"
         Me.CitiesBindingSource3.DataSource = Me.BradeDex
-        Me.CitiesBindingSource3.Sort = "City"
         '
         'CmbMesto4
         '
@@ -859,7 +850,6 @@ Partial Class PKNP
         '
         Me.CitiesBindingSource4.DataMember = "Cities"
         Me.CitiesBindingSource4.DataSource = Me.BradeDex
-        Me.CitiesBindingSource4.Sort = "City"
         '
         'DtpDuchod
         '
@@ -888,7 +878,6 @@ Partial Class PKNP
         '
         Me.CitiesBindingSource1.DataMember = "Cities"
         Me.CitiesBindingSource1.DataSource = Me.BradeDex
-        Me.CitiesBindingSource1.Sort = "City"
         '
         'DateTimePicker3
         '
@@ -1299,6 +1288,17 @@ Partial Class PKNP
         CType(Me.NudDays, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NudHours, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EmployersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatesBindingSource2.Sort = "State"
+        Me.StatesBindingSource5.Sort = "State"
+        Me.StatesBindingSource1.Sort = "State"
+        Me.StatesBindingSource.Sort = "State"
+        Me.StatesBindingSource3.Sort = "State"
+        Me.StatesBindingSource4.Sort = "State"
+        Me.CitiesBindingSource.Sort = "City"
+        Me.CitiesBindingSource2.Sort = "City"
+        Me.CitiesBindingSource3.Sort = "City"
+        Me.CitiesBindingSource4.Sort = "City"
+        Me.CitiesBindingSource1.Sort = "City"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

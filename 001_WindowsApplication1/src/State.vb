@@ -55,7 +55,7 @@ Public Class State
         End Set
     End Property
 
-    <Column(Storage:="_State", DbType:="VarChar(50)")> _
+    <Column(Name:="State", Storage:="_State", DbType:="VarChar(50)")> _
     Public Property State1() As String
         Get
             Return Me._State

@@ -34,7 +34,7 @@ Public Class ZippCode
         End Set
     End Property
 
-    <Column(Storage:="_ZippCode", DbType:="Int")> _
+    <Column(Name:="ZippCode", Storage:="_ZippCode", DbType:="Int")> _
     Public Property ZippCode1() As System.Nullable(Of Integer)
         Get
             Return Me._ZippCode
