@@ -48,6 +48,7 @@ Public Class Add_city
         ' Loaded once so switching back to the Czech Republic can restore the state combo; an
         ' empty result throws here.
         ID_stateCR = SQLQueries.SelectID_StateCR(db).ToArray(0)
+        CmbState.SelectedValue = ID_stateCR
         ' CmbState starts at x=413, so a width of 419 hides it and 579 shows it.
         Me.Width = 419
     End Sub
@@ -68,6 +69,12 @@ Public Class Add_city
     End Sub
 
     Private Sub CmbZippCode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbZippCode.GotFocus
-
+        ' After an OK from Add_ZippCode the list is read again and the newest postal code, the
+        ' one with the highest ID, is selected.
+        If Add_ZippCode.DialogResult = Windows.Forms.DialogResult.OK Then
+            Me.ZippCodesTableAdapter.Fill(Me.BradeDex.ZippCodes)
+            ZippCodesTableAdapter.Connection.Close()
+            CmbZippCode.SelectedValue = SQLQueries.SelectID_ZippCodeMax(db)
+        End If
     End Sub
 End Class

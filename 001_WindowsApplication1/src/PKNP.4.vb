@@ -344,7 +344,7 @@ Partial Public Class PKNP
 
             CmbMesto.SelectedValue = emplQuery(0).City.UID
             TxtRodStav2.Text = emplQuery(0).MaritalStatuss.ID_MaritalStatus
-            CmbMNarozeni.SelectedValue = emplQuery(0).City.UID
+            CmbMNarozeni.SelectedValue = emplQuery(0).City1.UID
             CmbStat2.SelectedValue = emplQuery(0).ID_State
             TxtPocetDeti.Text = emplQuery(0).ChildrenCount
             CmbStatObcan.SelectedValue = emplQuery(0).Citizenship
@@ -533,7 +533,23 @@ Partial Public Class PKNP
                 .ID_Employer = ZID,
                 .Name = TxtNazev.Text
                 }
+            newEmployer.Streat = TxtUlice4.Text
+            newEmployer.HouseNo = TxtCp4.Text
+            newEmployer.UID_CityTEmployers = CmbMesto3.SelectedValue
+            newEmployer.ID_ActivityTypeTEmployers = TxtDruhCinnosti4.Text
+            newEmployer.ID_StateTEmployers = CmbStatIC4.SelectedValue
+            newEmployer.AnticipatedGroosIncome = NudPrijem.Value
+            ' The same form that ComboBox1_SelectedIndexChanged reads: days, a space, hours.
+            newEmployer.WorkLoad = NudDays.Value & " " & NudHours.Value
+            newEmployer.IdentificationNo = TxtIC4.Text
+            newEmployer.VariableSymbol = TxtVariabilniSymbol4.Text
+            newEmployer.StartDate = DtmVstupDoZ.Value.ToString("dd.MM.yyyy")
+            newEmployer.StopDate = DtmUkonceniZ.Value.ToString("dd.MM.yyyy")
 
+            db.Employers.InsertOnSubmit(newEmployer)
+            db.SubmitChanges()
+        Else
+            MessageBox.Show("Vyplňte tato prázdná pole: " & emptyfields3, "Chyba", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 

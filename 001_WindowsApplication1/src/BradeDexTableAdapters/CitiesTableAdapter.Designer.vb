@@ -95,7 +95,7 @@ Namespace BradeDexTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Cities] ([ID_ZippCode_TCity], [City], [ID_State_TCity]) VALUE"& _ 
-                "S (@ID_ZippCode_TCity, @City, @ID_State_TCity)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT UID, ID_ZippCode_TCity, City, ID_State_TCity FROM Cities WHERE (UID = SCO"& _ 
+                "S (@ID_ZippCode_TCity, @City, @ID_State_TCity);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT UID, ID_ZippCode_TCity, City, ID_State_TCity FROM Cities WHERE (UID = SCO"& _ 
                 "PE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID_ZippCode_TCity", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID_ZippCode_TCity", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))

@@ -93,7 +93,7 @@ Namespace BradeDexTableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[ZippCodes] ([ID_ZippCode], [ZippCode]) VALUES (@ID_ZippCode, "& _ 
-                "@ZippCode)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ID_ZippCode, ZippCode FROM ZippCodes WHERE (ID_ZippCode = @ID_ZippCode)"
+                "@ZippCode);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ID_ZippCode, ZippCode FROM ZippCodes WHERE (ID_ZippCode = @ID_ZippCode)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ID_ZippCode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ID_ZippCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@ZippCode", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "ZippCode", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
