@@ -129,6 +129,7 @@ Public NotInheritable Class StandIns
 
     Public Shared Sub Start()
         DatabaseFile = Path.Combine(Path.GetTempPath(), "GALNEVEX-tests-" & Process.GetCurrentProcess().Id & ".db")
+        If File.Exists(DatabaseFile) Then File.Delete(DatabaseFile)
         Dim sqlPort As Integer = FreePort()
         StartProcess(Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll"),
                      sqlPort & " """ & Path.Combine(Root, "001_WindowsApplication1", "src", "Database", "GALNEVEX.sql") & """ """ & DatabaseFile & """", "SQL Server stand-in on")
@@ -136,10 +137,19 @@ Public NotInheritable Class StandIns
         MySettings.Default("GalneVexConnectionString") = connection
         MySettings.Default("GALNEVEXConnectionString1") = connection
         MySettings.Default("GALNEVEXConnectionString3") = connection
+        Dim certificates As String = Path.Combine(Root, "stubs", "certificates")
+        Process.Start("bash", Quote(Path.Combine(Root, "stubs", "make-certificates.sh")) & " " & Quote(certificates)).WaitForExit()
+        Dim gatewayPort As Integer = FreePort()
+        StartProcess(Path.Combine(Root, "stubs", "Gateway", "bin", "Debug", "net10.0", "Gateway.dll"),
+                     Quote(Path.Combine(certificates, "gateway.pfx")) & " " & gatewayPort & " 1", "Gateway stand-in on")
+        MySettings.Default("SubmissionURL") = "http://127.0.0.1:" & gatewayPort & "/submission"
     End Sub
 
+    Private Shared Function Quote(ByVal text As String) As String
+        Return """" & text & """"
+    End Function
+
     Private Shared Sub StartProcess(ByVal dll As String, ByVal arguments As String, ByVal readyLine As String)
-        If File.Exists(DatabaseFile) Then File.Delete(DatabaseFile)
         Dim info As New ProcessStartInfo("dotnet", """" & dll & """ " & arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Dim p As Process = Process.Start(info)
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not p.HasExited Then p.Kill()

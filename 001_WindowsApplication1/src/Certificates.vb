@@ -44,12 +44,18 @@ Public Class Certificates
         If Me.Text = "Certifikát pro digitální podpis" Then
             PKNP.Label1.Text = ListView1.SelectedItems(0).SubItems(1).Text
             Vypis.Label4.Text = ListView1.SelectedItems(0).Text
+            ' Mono disables the other forms while this dialog is modal, and PerformClick does
+            ' nothing on a disabled form, so PKNP is enabled for the click.
+            Dim enabled As Boolean = PKNP.Enabled
+            PKNP.Enabled = True
             PKNP.Button4.PerformClick()
+            PKNP.Enabled = enabled
             Exit Sub
         End If
         If Me.Text = "Certifikát pro šifrování zprávy" Then
             PKNP.Label2.Text = ListView1.SelectedItems(0).SubItems(1).Text
             Vypis.Label5.Text = ListView1.SelectedItems(0).Text
+            PKNP.Enabled = True
             PKNP.BtnOdeslat.PerformClick()
             Me.Close()
             Exit Sub
