@@ -17,11 +17,15 @@ Friend NotInheritable Class Ui
         Dim ready As New ManualResetEvent(False)
         Dim created As Control = Nothing
         Dim thread As New Thread(Sub()
-                                     Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
-                                     AddHandler Application.ThreadException, Sub(s, e) failure = e.Exception
-                                     created = New Control()
-                                     created.CreateControl()
-                                     Dim handle = created.Handle
+                                     Try
+                                         Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException, True)
+                                         AddHandler Application.ThreadException, Sub(s, e) failure = e.Exception
+                                         created = New Control()
+                                         created.CreateControl()
+                                         Dim handle = created.Handle
+                                     Catch ex As Exception
+                                         failure = ex
+                                     End Try
                                      ready.Set()
                                      Application.Run()
                                  End Sub)
@@ -29,6 +33,7 @@ Friend NotInheritable Class Ui
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         ready.WaitOne()
+        If failure IsNot Nothing Then Throw New Exception("The UI thread did not start", failure)
         marshal = created
         StandIns.Start()
     End Sub
