@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The birth number dialog and check, and the IČ check, as PKNP uses them.</summary>
 Public Class ChecksTests
     Implements IDisposable
@@ -8,14 +6,10 @@ Public Class ChecksTests
         Ui.CloseAll()
     End Sub
 
-    Private Shared Sub LostFocus(ByVal control As Control)
-        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub FocusingTheBirthNumberTakesAValidNumberAndRefusesAWrongOne()
         Dim form As PKNP = DatabaseTests.OpenPknp()
-        Ui.Start(Sub() DatabaseTests.GotFocus(form.TxtRC1))
+        Ui.Start(Sub() Ui.RaiseFocus(form.TxtRC1, "OnGotFocus"))
         Dim dialog As Rodne_cislo = Ui.WaitFor(Of Rodne_cislo)()
         Ui.Run(Sub() dialog.TxtRC.Text = "800315/1234")
         Ui.Start(Sub() dialog.OK_Button.PerformClick())
@@ -36,7 +30,7 @@ Public Class ChecksTests
         Dim form As PKNP = DatabaseTests.OpenPknp()
         Ui.Start(Sub()
                      form.TxtRC1.Text = "123 456 7890"
-                     LostFocus(form.TxtRC1)
+                     Ui.RaiseFocus(form.TxtRC1, "OnLostFocus")
                  End Sub)
         Dim dialog As Rodne_cislo = Ui.WaitFor(Of Rodne_cislo)()
         Ui.Run(Sub() dialog.Cancel_Button.PerformClick())
@@ -48,10 +42,10 @@ Public Class ChecksTests
         Dim form As PKNP = DatabaseTests.OpenPknp()
         Ui.Run(Sub()
                    form.TxtIC4.Text = "25596642"
-                   LostFocus(form.TxtIC4)
+                   Ui.RaiseFocus(form.TxtIC4, "OnLostFocus")
                    Assert.Equal("", form.TxtIC4.Text)
                    form.TxtIC4.Text = "25596641"
-                   LostFocus(form.TxtIC4)
+                   Ui.RaiseFocus(form.TxtIC4, "OnLostFocus")
                    Assert.Equal("25596641", form.TxtIC4.Text)
                End Sub)
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The jobs on the database: PKNP's lists, picking rows, adding cities, states, employees, employers.</summary>
 Public Class DatabaseTests
     Implements IDisposable
@@ -12,11 +10,6 @@ Public Class DatabaseTests
         Ui.Run(Sub() MyProject.Forms.Main.PřihláškaKNemocenskémuPojištěníToolStripMenuItem.PerformClick())
         Return Ui.Forms.PKNP
     End Function
-
-    ''' <summary>What the control does when it gets the focus.</summary>
-    Friend Shared Sub GotFocus(ByVal control As Control)
-        GetType(Control).GetMethod("OnGotFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub OpeningPknpFillsEveryList()
@@ -96,7 +89,7 @@ Public Class DatabaseTests
         Ui.Start(Sub() zip.OK_Button.PerformClick())
         Assert.Equal("Přidat PSČ 50002?", Ui.Answer(DialogResult.OK))
         Ui.Run(Sub()
-                   GotFocus(city.CmbZippCode)
+                   Ui.RaiseFocus(city.CmbZippCode, "OnGotFocus")
                    Assert.Equal("50002", city.CmbZippCode.Text)
                    city.TxtNewMesto.Text = "Hradec Králové"
                End Sub)
@@ -104,7 +97,7 @@ Public Class DatabaseTests
         Assert.Equal("Přidat město Hradec Králové s PSČ 50002?", Ui.Answer(DialogResult.OK))
         Ui.Run(Sub()
                    Assert.False(city.Visible)
-                   GotFocus(form.CmbMesto)
+                   Ui.RaiseFocus(form.CmbMesto, "OnGotFocus")
                    Assert.Equal("Hradec Králové", form.CmbMesto.Text)
                    Assert.Equal("50002", form.TxtPSC2.Text)
                End Sub)
@@ -141,7 +134,7 @@ Public Class DatabaseTests
         Ui.Start(Sub() state.OK_Button.PerformClick())
         Assert.Equal("Přidat stát Polsko?", Ui.Answer(DialogResult.OK))
         Ui.Run(Sub()
-                   GotFocus(form.CmbStat2)
+                   Ui.RaiseFocus(form.CmbStat2, "OnGotFocus")
                    Assert.Equal("Polsko", form.CmbStat2.Text)
                End Sub)
     End Sub

@@ -103,6 +103,11 @@ Friend NotInheritable Class Ui
         Throw New TimeoutException("No message box opened")
     End Function
 
+    ''' <summary>Raises the control's GotFocus or LostFocus as the focus moving would.</summary>
+    Public Shared Sub RaiseFocus(ByVal control As Control, ByVal onEvent As String)
+        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>The program's default instance of a form, as My.Forms gives it on the UI thread.</summary>
     Public Shared ReadOnly Property Forms As MyProject.MyForms
         Get
