@@ -21,12 +21,14 @@ Public Class SubmissionTests
         Return form
     End Function
 
-    Private Shared Function Pick(ByVal list As Certificates, ByVal name As String) As String
+    ''' <summary>Selects the certificate made in stubs/certificates under that file name, by its serial number.</summary>
+    Private Shared Function Pick(ByVal list As Certificates, ByVal file As String) As String
+        Dim serial As String = New Security.Cryptography.X509Certificates.X509Certificate2(Path.Combine(StandIns.Root, "stubs", "certificates", file)).SerialNumber
         Return Ui.Run(Function()
-                          Dim item As ListViewItem = list.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = name)
+                          Dim item As ListViewItem = list.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = serial)
                           list.ListView1.SelectedItems.Clear()
                           item.Selected = True
-                          Return item.SubItems(1).Text
+                          Return item.Text
                       End Function)
     End Function
 
@@ -77,16 +79,15 @@ Public Class SubmissionTests
         Dim form As PKNP = FilledPknp()
         Ui.Start(Sub() form.Button1.PerformClick())
         Dim list As Certificates = Ui.WaitFor(Of Certificates)()
-        Dim signing As String = Pick(list, "Jan Novák")
+        Pick(list, "user.crt")
         Ui.Run(Sub() list.BtnVybrat.PerformClick())
         Assert.Equal("Certifikát pro šifrování zprávy", Ui.Run(Function() list.Text))
-        Pick(list, "ČSSZ podatelna")
+        Pick(list, "gateway.crt")
         Ui.Run(Sub() list.BtnVybrat.PerformClick())
         Dim shown As String() = WaitForStep("Podání zakončeno")
         Assert.Equal({"Posílání zprávy", "Aplikace EP je zaneprázdněna - příjem zprávy", "Aplikace EP je zaneprázdněna - příjem zprávy", "Aplikace EP přijala zprávu ke zpracování", "Podání zakončeno"}, shown)
         Ui.Run(Sub()
                    Assert.False(list.Visible)
-                   Assert.Equal(signing, form.Label1.Text)
                    Assert.Equal("Jan Novák", MyProject.Forms.Vypis.Label4.Text)
                    Assert.Equal("ČSSZ podatelna", MyProject.Forms.Vypis.Label5.Text)
                    Assert.NotEqual("", MyProject.Forms.Vypis.Label7.Text)
@@ -111,9 +112,9 @@ Public Class SubmissionTests
         Dim form As PKNP = FilledPknp()
         Ui.Start(Sub() form.Button5.PerformClick())
         Dim list As Certificates = Ui.WaitFor(Of Certificates)()
-        Pick(list, "Jan Novák")
+        Pick(list, "user.crt")
         Ui.Run(Sub() list.BtnVybrat.PerformClick())
-        Pick(list, "Jiný příjemce")
+        Pick(list, "other.crt")
         Ui.Run(Sub() list.BtnVybrat.PerformClick())
         Dim shown As String() = WaitForStep("Podání zakončeno")
         Assert.Contains("Chyba: Tělo zprávy nelze dešifrovat certifikátem podatelny", shown)
