@@ -54,7 +54,8 @@ Public Class ChecksTests
     Public Sub BirthNumberRules()
         Assert.True(kontrola_RC("8003151233"))
         Assert.True(kontrola_RC("800 315 1233"))
-        Assert.True(kontrola_RC("800315/1233"))
+        ' A slash is refused: the saves take the number with its spaces removed only.
+        Assert.False(kontrola_RC("800315/1233"))
         Assert.False(kontrola_RC("8003151234"))
         ' Women's months carry 50; from 2004 men's carry 20 and women's 70, but not before.
         Assert.True(kontrola_RC("8557224005"))

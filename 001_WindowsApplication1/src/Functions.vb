@@ -50,14 +50,14 @@ End Class
 Public Module Kontrolky
 
     ''' <summary>
-    ''' Czech birth number, typed with or without the spaces of "XXX XXX XXXX" or a slash. Nine
+    ''' Czech birth number, typed as digits, with or without the spaces of "XXX XXX XXXX". Nine
     ''' digits are valid only for people born before 1954; ten digits must be divisible by 11, or
     ''' the first nine leave 10 and the last digit is 0. The month may carry +50 for women and +20
     ''' or +70 for numbers given from 2004; the day must exist in that month.
     ''' </summary>
     Public Function kontrola_RC(ByVal RC As String) As Boolean
         If RC Is Nothing Then Return False
-        Dim cislo As String = RC.Replace(" ", "").Replace("/", "")
+        Dim cislo As String = RC.Replace(" ", "")
         If Not System.Text.RegularExpressions.Regex.IsMatch(cislo, "^\d{9,10}$") Then
             Return False
         End If

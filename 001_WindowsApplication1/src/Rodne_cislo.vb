@@ -7,7 +7,7 @@ Public Class Rodne_cislo
             Exit Sub
         End If
         ' The field shows the number grouped as "XXX XXX XXXX".
-        Dim cislo As String = TxtRC.Text.Replace(" ", "").Replace("/", "")
+        Dim cislo As String = TxtRC.Text.Replace(" ", "")
         PKNP.TxtRC1.Text = cislo.Substring(0, 3) & " " & cislo.Substring(3, 3) & " " & cislo.Substring(6)
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
