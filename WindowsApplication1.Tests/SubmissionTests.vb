@@ -16,7 +16,6 @@ Public Class SubmissionTests
         Ui.Run(Sub()
                    form.CmbEmploye.SelectedValue = 1
                    form.CmbZamestnavatel.SelectedValue = 1
-                   form.CmbOssz.SelectedValue = 340
                End Sub)
         Return form
     End Function
@@ -77,6 +76,8 @@ Public Class SubmissionTests
     <Fact>
     Public Sub SigningAndEncryptingSendsTheApplicationToItsEnd()
         Dim form As PKNP = FilledPknp()
+        ' The pension type is picked in its list; the OSSZ office stays as the form shows it.
+        Ui.Run(Sub() form.CmbDruhDuchodu5.SelectedValue = "S")
         Ui.Start(Sub() form.Button1.PerformClick())
         Dim list As Certificates = Ui.WaitFor(Of Certificates)()
         Pick(list, "user.crt")
@@ -94,6 +95,7 @@ Public Class SubmissionTests
                    Assert.True(MyProject.Forms.Vypis.Button1.Enabled)
                End Sub)
         Dim data As XElement = XElement.Load("datovaVetev.xml")
+        Assert.Equal("101", data.<employee>.@dep)
         Assert.Equal("8003151233", data.<employee>.<client>.@bno)
         Assert.Equal("25596641", data.<employee>.<comp>.@id)
         Assert.True(File.Exists("test.xml"))

@@ -49,6 +49,8 @@ Public Class Add_city
         ' empty result throws here.
         ID_stateCR = SQLQueries.SelectID_StateCR(db).ToArray(0)
         CmbState.SelectedValue = ID_stateCR
+        ' Under Mono the postal code shown must be taken as the selection, as under .NET.
+        CmbZippCode.SelectedIndex = ZippCodesBindingSource.Position
         ' CmbState starts at x=413, so a width of 419 hides it and 579 shows it.
         Me.Width = 419
     End Sub

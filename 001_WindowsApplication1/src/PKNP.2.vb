@@ -30,6 +30,12 @@ Partial Public Class PKNP
     ' UID_State_other stays unset.
     UID_State_other = SelStateUID_jine.ToArray()(0)
 
+    ' Under Mono a combo does not take its list's current row when the list is filled, so each
+    ' shown list takes it here, as under .NET: the places first, then the records that set them.
+    For Each combo As ComboBox In {CmbMesto, CmbMesto2, CmbMesto3, CmbMesto4, CmbMNarozeni, CmbStat2, CmbStat3, CmbStat4, CmbStat6, CmbStatIC4, CmbStatObcan, CmbOssz, CmbPojistovna, CmbZamestnavatel, CmbEmploye}
+      combo.SelectedIndex = CType(combo.DataSource, BindingSource).Position
+    Next
+
     Cursor.Current = Cursors.Default
   End Sub
 
