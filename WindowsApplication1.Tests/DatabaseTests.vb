@@ -70,6 +70,22 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub APickListShowsOnFocusWritesItsCodeAndHidesOnLeaving()
+        Dim form As PKNP = OpenPknp()
+        Ui.Run(Sub()
+                   form.CmbZamestnavatel.SelectedValue = 1
+                   Ui.RaiseFocus(form.TxtDruhCinnosti4, "OnGotFocus")
+                   Assert.True(form.CmbDCinnosti4.Visible)
+                   ' Activity "Z" sets days and hours to 1 and the income to 0.
+                   form.CmbDCinnosti4.SelectedValue = "Z"
+                   Assert.Equal("Z", form.TxtDruhCinnosti4.Text)
+                   Assert.Equal({1D, 1D, 0D}, {form.NudDays.Value, form.NudHours.Value, form.NudPrijem.Value})
+                   Ui.RaiseFocus(form.CmbDCinnosti4, "OnLostFocus")
+                   Assert.False(form.CmbDCinnosti4.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PickingACityFillsItsPostalCode()
         Dim form As PKNP = OpenPknp()
         Ui.Run(Sub()
