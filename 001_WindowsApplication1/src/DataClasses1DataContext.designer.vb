@@ -18,10 +18,6 @@ Public Class DataClasses1DataContext
         MyBase.New(My.MySettings.Default.GALNEVEXConnectionString1, mappingSource)
     End Sub
     
-    Public Sub New(ByVal connection As String)
-        MyBase.New(connection, mappingSource)
-    End Sub
-    
     Public ReadOnly Property Cities() As System.Data.Linq.Table(Of City)
         Get
             Return Me.GetTable(Of City)
