@@ -179,7 +179,6 @@ Public Class DatabaseTests
         Ui.Run(Sub()
                    form.CmbEmploye.SelectedValue = 2
                    form.TxtPrijmeni1.Text = "Dvořáková"
-                   form.CmbDruhDuchodu5.SelectedValue = "S"
                End Sub)
         Ui.Start(Sub() form.BtnAddEmploye.PerformClick())
         Assert.StartsWith("Byl zaměstnanec pojištěn u cizozemské pojištovny?", Ui.Answer(DialogResult.No))
@@ -187,6 +186,7 @@ Public Class DatabaseTests
         Assert.Equal("8557224005", saved.PIN)
         Assert.Equal(4, saved.UID_CityBirthPlaceTEmployes)
         Assert.Equal("S", saved.ID_IncomeTypeTEmployes)
+        Assert.Equal("01.09.2020", saved.StartDateIncome)
         Assert.Null(saved.ID_InsuranceCompanyTEmployes)
     End Sub
 
@@ -196,7 +196,6 @@ Public Class DatabaseTests
         Ui.Run(Sub()
                    form.CmbEmploye.SelectedValue = 1
                    form.TxtPrijmeni1.Text = "Černý"
-                   form.CmbDruhDuchodu5.SelectedValue = "0"
                    form.CmbPojistovna.SelectedValue = 2
                    form.TxtCizozemskeCisloPoj6.Text = "AT-77"
                End Sub)

@@ -76,8 +76,6 @@ Public Class SubmissionTests
     <Fact>
     Public Sub SigningAndEncryptingSendsTheApplicationToItsEnd()
         Dim form As PKNP = FilledPknp()
-        ' The pension type is picked in its list; the OSSZ office stays as the form shows it.
-        Ui.Run(Sub() form.CmbDruhDuchodu5.SelectedValue = "S")
         Ui.Start(Sub() form.Button1.PerformClick())
         Dim list As Certificates = Ui.WaitFor(Of Certificates)()
         Pick(list, "user.crt")

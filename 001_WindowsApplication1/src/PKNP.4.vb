@@ -356,7 +356,7 @@ Partial Public Class PKNP
             Else
                 CmbMesto2.SelectedValue = emplQuery(0).UID_City2TEmployes
             End If
-            TxtDruhDuchodu.Text = emplQuery(0).IncomeType.ID_IncomeType
+            CmbDruhDuchodu5.SelectedValue = emplQuery(0).IncomeType.ID_IncomeType
             ' Or evaluates both sides. Comparing a null string with "" is True in Visual Basic, so
             ' a null date is skipped without an error.
             If IsNothing(emplQuery(0).StartDateIncome) Or emplQuery(0).StartDateIncome = "" Then
