@@ -82,14 +82,16 @@ Partial Public Class PKNP
 
 #Region "Pridavanie miest a statov"
     Private Sub CmbMesto_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbMesto.GotFocus
-        ' Add_city keeps the result of its last close, so this runs on every focus after an OK,
-        ' not just the first. The newest city is taken to be the one with the highest UID, and
-        ' that value must be present in the refilled Cities table for the selection to take.
+        ' Add_city keeps the result of its last close, so it is reset once handled and this runs
+        ' only on the first focus after an OK. The newest city is taken to be the one with the
+        ' highest UID, and that value must be present in the refilled Cities table for the
+        ' selection to take.
         If Add_city.DialogResult = DialogResult.OK Then
             CitiesTableAdapter.Fill(BradeDex.Cities)
             CitiesTableAdapter.Connection.Close()
             Dim ID As Integer = SQLQueries.SelectMaxUID_TCity(db)
             CmbMesto.SelectedValue = ID
+            Add_city.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -114,6 +116,7 @@ Partial Public Class PKNP
             CitiesTableAdapter.Fill(BradeDex.Cities)
             Dim ID As Integer = SQLQueries.SelectMaxUID_TCity(db)
             CmbMesto2.SelectedValue = ID
+            Add_city.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -133,6 +136,7 @@ Partial Public Class PKNP
             CitiesTableAdapter.Fill(BradeDex.Cities)
             Dim ID As Integer = SQLQueries.SelectMaxUID_TCity(db)
             CmbMesto3.SelectedValue = ID
+            Add_city.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -152,6 +156,7 @@ Partial Public Class PKNP
             CitiesTableAdapter.Fill(BradeDex.Cities)
             Dim ID As Integer = SQLQueries.SelectMaxUID_TCity(db)
             CmbMesto4.SelectedValue = ID
+            Add_city.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -173,6 +178,7 @@ Partial Public Class PKNP
             StatesTableAdapter.Fill(BradeDex.States)
             Dim nID As Integer = SQLQueries.ID_StateMaxTStates(db)
             CmbStat2.SelectedValue = nID
+            Add_state.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -189,6 +195,7 @@ Partial Public Class PKNP
             StatesTableAdapter.Fill(BradeDex.States)
             Dim nID As Integer = SQLQueries.ID_StateMaxTStates(db)
             CmbStat3.SelectedValue = nID
+            Add_state.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -203,6 +210,7 @@ Partial Public Class PKNP
             StatesTableAdapter.Fill(BradeDex.States)
             Dim nID As Integer = SQLQueries.ID_StateMaxTStates(db)
             CmbStat4.SelectedValue = nID
+            Add_state.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -217,6 +225,7 @@ Partial Public Class PKNP
             StatesTableAdapter.Fill(BradeDex.States)
             Dim nID As Integer = SQLQueries.ID_StateMaxTStates(db)
             CmbStat6.SelectedValue = nID
+            Add_state.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -231,6 +240,7 @@ Partial Public Class PKNP
             StatesTableAdapter.Fill(BradeDex.States)
             Dim nID As Integer = SQLQueries.ID_StateMaxTStates(db)
             CmbStatIC4.SelectedValue = nID
+            Add_state.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
@@ -245,6 +255,7 @@ Partial Public Class PKNP
             StatesTableAdapter.Fill(BradeDex.States)
             Dim nID As Integer = SQLQueries.ID_StateMaxTStates(db)
             CmbStatObcan.SelectedValue = nID
+            Add_state.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 
