@@ -367,13 +367,13 @@ Partial Public Class PKNP
                 PocetDeti = ""
             End If
 
-            If CmbStat3.SelectedValue <> UID_State_other Or Not (CmbStat3.Text = "") Then
+            If CmbStat3.SelectedValue = UID_State_other Or CmbStat3.Text = "" Then
                 n12 = ""
 
             Else
 
                 Dim seleste5 As List(Of State)
-                Dim id4 As Integer = CmbZamestnavatel.SelectedValue
+                Dim id4 As Integer = CmbStat3.SelectedValue
                 seleste5 = SQLQueries.SelectStateWhereID(db, id4).ToList
                 n12 = seleste5(0).code_state
             End If
@@ -407,7 +407,7 @@ Partial Public Class PKNP
                 u2 = TxtUlice6.Text
                 cp1 = TxtCp6.Text
                 psc3 = TxtPSC5.Text
-                cit3 = CmbMesto4.SelectedValue
+                cit3 = CmbMesto4.Text
                 Dim seleste7 As List(Of State)
                 seleste7 = SQLQueries.SelectStateWhereID(db, CInt(CmbStat6.SelectedValue)).ToList
                 poj_stat = seleste7(0).code_state
@@ -426,7 +426,7 @@ Partial Public Class PKNP
                 ul1 = TxtUlice3.Text
                 cp = TxtCP3.Text
                 psc4 = TxtPSC3.Text
-                cit = CmbMesto2.SelectedValue
+                cit = CmbMesto2.Text
 
             Else
                 ul1 = ""
@@ -438,11 +438,11 @@ Partial Public Class PKNP
 
 
             ' Same rule as above: pension type "0" gives an empty tak attribute. Otherwise the
-            ' year has two digits, e.g. 5 March 2024 gives "24-03-05".
+            ' year has four digits, e.g. 5 March 2024 gives "2024-03-05".
             If TxtDruhDuchodu.Text = "0" Then
                 Datum_od = ""
             Else
-                Datum_od = DtpDuchod.Value.ToString("yy-MM-dd")
+                Datum_od = DtpDuchod.Value.ToString("yyyy-MM-dd")
             End If
 
             Dim el As XElement
