@@ -217,7 +217,7 @@ Partial Public Class PKNP
             If (String.Equals(Me._Date, value) = False) Then
                 Me.SendPropertyChanging()
                 Me._Date = value
-                Me.SendPropertyChanged("[Date]")
+                Me.SendPropertyChanged("Date")
             End If
         End Set
     End Property
