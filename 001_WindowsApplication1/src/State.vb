@@ -42,10 +42,10 @@ Public Class State
         Set(ByVal value As Integer)
             If ((Me._ID_State = value) _
                         = False) Then
-                ' ID_State is also the key behind the Employe association. Once that reference
-                ' is loaded or assigned, changing the key directly would disagree with it, so
-                ' it throws; set Employe instead.
-                If Me._Employe.HasLoadedOrAssignedValue Then
+                ' ID_State is also the key behind the Employe and Employe1 associations. Once
+                ' either reference is loaded or assigned, changing the key directly would
+                ' disagree with it, so it throws; set Employe or Employe1 instead.
+                If (Me._Employe.HasLoadedOrAssignedValue OrElse Me._Employe1.HasLoadedOrAssignedValue) Then
                     Throw New System.Data.Linq.ForeignKeyReferenceAlreadyHasValueException
                 End If
                 Me.SendPropertyChanging()
