@@ -71,12 +71,13 @@ Public Class Add_city
     End Sub
 
     Private Sub CmbZippCode_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbZippCode.GotFocus
-        ' After an OK from Add_ZippCode the list is read again and the newest postal code, the
-        ' one with the highest ID, is selected.
+        ' On the first focus after an OK from Add_ZippCode the list is read again and the newest
+        ' postal code, the one with the highest ID, is selected.
         If Add_ZippCode.DialogResult = Windows.Forms.DialogResult.OK Then
             Me.ZippCodesTableAdapter.Fill(Me.BradeDex.ZippCodes)
             ZippCodesTableAdapter.Connection.Close()
             CmbZippCode.SelectedValue = SQLQueries.SelectID_ZippCodeMax(db)
+            Add_ZippCode.DialogResult = Windows.Forms.DialogResult.Abort
         End If
     End Sub
 End Class
