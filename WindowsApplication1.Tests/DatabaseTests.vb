@@ -107,6 +107,11 @@ Public Class DatabaseTests
         Ui.Run(Sub()
                    Ui.RaiseFocus(city.CmbZippCode, "OnGotFocus")
                    Assert.Equal("50002", city.CmbZippCode.Text)
+                   Dim added As Object = city.CmbZippCode.SelectedValue
+                   city.CmbZippCode.SelectedValue = 1
+                   Ui.RaiseFocus(city.CmbZippCode, "OnGotFocus")
+                   Assert.Equal("11000", city.CmbZippCode.Text)
+                   city.CmbZippCode.SelectedValue = added
                    city.TxtNewMesto.Text = "Hradec Králové"
                End Sub)
         Ui.Start(Sub() city.OK_Button.PerformClick())
@@ -116,6 +121,9 @@ Public Class DatabaseTests
                    Ui.RaiseFocus(form.CmbMesto, "OnGotFocus")
                    Assert.Equal("Hradec Králové", form.CmbMesto.Text)
                    Assert.Equal("50002", form.TxtPSC2.Text)
+                   form.CmbMesto.SelectedValue = 2
+                   Ui.RaiseFocus(form.CmbMesto, "OnGotFocus")
+                   Assert.Equal("Brno", form.CmbMesto.Text)
                End Sub)
     End Sub
 
@@ -152,6 +160,9 @@ Public Class DatabaseTests
         Ui.Run(Sub()
                    Ui.RaiseFocus(form.CmbStat2, "OnGotFocus")
                    Assert.Equal("Polsko", form.CmbStat2.Text)
+                   form.CmbStat2.SelectedValue = 2
+                   Ui.RaiseFocus(form.CmbStat2, "OnGotFocus")
+                   Assert.Equal("Slovensko", form.CmbStat2.Text)
                End Sub)
     End Sub
 
