@@ -76,6 +76,16 @@ Public Class SubmissionTests
     <Fact>
     Public Sub SigningAndEncryptingSendsTheApplicationToItsEnd()
         Dim form As PKNP = FilledPknp()
+        Ui.Run(Sub()
+                   form.ChcbPobyt2.Checked = True
+                   form.TxtUlice3.Text = "Krátká"
+                   form.TxtCP3.Text = "8"
+                   form.CmbMesto2.SelectedValue = 3
+                   form.Chcbpojistovna.Checked = True
+                   form.TxtCizozemskeCisloPoj6.Text = "SK123456"
+                   form.CmbDruhDuchodu5.SelectedValue = "S"
+                   form.DtpDuchod.Value = New Date(2020, 9, 1)
+               End Sub)
         Ui.Start(Sub() form.Button1.PerformClick())
         Dim list As Certificates = Ui.WaitFor(Of Certificates)()
         Pick(list, "user.crt")
@@ -96,6 +106,10 @@ Public Class SubmissionTests
         Assert.Equal("101", data.<employee>.@dep)
         Assert.Equal("8003151233", data.<employee>.<client>.@bno)
         Assert.Equal("25596641", data.<employee>.<comp>.@id)
+        Assert.Equal("CZ", data.<employee>.<job>.@per)
+        Assert.Equal("Ostrava", data.<employee>.<client>.<fdr>.@cit)
+        Assert.Equal("Bratislava", data.<employee>.<forin>.@cit)
+        Assert.Equal("2020-09-01", data.<employee>.<pens>.@tak)
         Assert.True(File.Exists("test.xml"))
     End Sub
 
