@@ -142,7 +142,7 @@ Public NotInheritable Class StandIns
         If File.Exists(DatabaseFile) Then File.Delete(DatabaseFile)
         Dim sqlPort As Integer = FreePort()
         StartProcess(Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll"),
-                     sqlPort & " """ & Path.Combine(Root, "001_WindowsApplication1", "src", "Database", "GALNEVEX.sql") & """ """ & DatabaseFile & """", "SQL Server stand-in on")
+                     sqlPort & " """ & Path.Combine(Root, "WindowsApplication1", "Database", "GALNEVEX.sql") & """ """ & DatabaseFile & """", "SQL Server stand-in on")
         Dim connection As String = "Data Source=127.0.0.1," & sqlPort & ";Initial Catalog=GALNEVEX;User ID=galnevex;Password=galnevex;Pooling=false"
         MySettings.Default("GalneVexConnectionString") = connection
         MySettings.Default("GALNEVEXConnectionString1") = connection
