@@ -539,7 +539,7 @@ Partial Public Class PKNP
             newEmployer.ID_ActivityTypeTEmployers = TxtDruhCinnosti4.Text
             newEmployer.ID_StateTEmployers = CmbStatIC4.SelectedValue
             newEmployer.AnticipatedGroosIncome = NudPrijem.Value
-            ' The same form that ComboBox1_SelectedIndexChanged reads: days, a space, hours.
+            ' The same form that CmbZamestnavatel_SelectedIndexChanged reads: days, a space, hours.
             newEmployer.WorkLoad = NudDays.Value & " " & NudHours.Value
             newEmployer.IdentificationNo = TxtIC4.Text
             newEmployer.VariableSymbol = TxtVariabilniSymbol4.Text
@@ -560,7 +560,7 @@ Partial Public Class PKNP
     ''' <summary>
     ''' Fills the employer fields and work schedule from the selected employer.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbZamestnavatel.SelectedIndexChanged
+    Private Sub CmbZamestnavatel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbZamestnavatel.SelectedIndexChanged
         Dim zamQuery As List(Of Employer)
         Dim zamQneryId As Integer
 
