@@ -14,7 +14,7 @@ Partial Public Class PKNP
         Dim ulice2, cp2 As String
         Dim c2 As Integer?
         Dim Datum_od2 As String
-        Dim n3, n6, n7, n8, dalsi_prijmeni, Titul, PocetDeti, n12, n4, n1, n13 As String
+        Dim stat_obcanstvi, stat_ic, stat_zamestnavatele, stat_bydliste, dalsi_prijmeni, Titul, PocetDeti, stat_cinnosti, hodin_tydne, dni_tydne, prijem As String
         Dim nazev_poj, u2, cp1, psc3, cit3, poj_stat, cis_pojist As String
         Dim ul1, cp, psc4, cit, Datum_od As String
 
@@ -330,21 +330,21 @@ Partial Public Class PKNP
             ' The first matching row supplies the state code. If an id has no row, indexing the
             ' empty list throws.
             seleste = SQLQueries.SelectStateWhereID(db, CInt(CmbStatObcan.SelectedValue)).ToList
-            n3 = seleste(0).code_state
+            stat_obcanstvi = seleste(0).code_state
 
 
             Dim seleste2 As List(Of State)
             seleste2 = SQLQueries.SelectStateWhereID(db, CInt(CmbStatIC4.SelectedValue)).ToList
-            n6 = seleste2(0).code_state
+            stat_ic = seleste2(0).code_state
 
             Dim seleste3 As List(Of State)
             seleste3 = SQLQueries.SelectStateWhereID(db, CInt(CmbStat4.SelectedValue)).ToList
-            n7 = seleste3(0).code_state
+            stat_zamestnavatele = seleste3(0).code_state
 
 
             Dim seleste4 As List(Of State)
             seleste4 = SQLQueries.SelectStateWhereID(db, CInt(CmbStat2.SelectedValue)).ToList
-            n8 = seleste4(0).code_state
+            stat_bydliste = seleste4(0).code_state
 
 
             ' In VB, comparing a string with Nothing treats Nothing as "". Both tests therefore
@@ -368,35 +368,34 @@ Partial Public Class PKNP
             End If
 
             If CmbStat3.SelectedValue = UID_State_other Or CmbStat3.Text = "" Then
-                n12 = ""
+                stat_cinnosti = ""
 
             Else
 
                 Dim seleste5 As List(Of State)
-                Dim id4 As Integer = CmbStat3.SelectedValue
-                seleste5 = SQLQueries.SelectStateWhereID(db, id4).ToList
-                n12 = seleste5(0).code_state
+                seleste5 = SQLQueries.SelectStateWhereID(db, CInt(CmbStat3.SelectedValue)).ToList
+                stat_cinnosti = seleste5(0).code_state
             End If
 
 
             If Not (NudDays.Value = 0) And Not (NudHours.Value = 0) Then
-                n4 = NudHours.Value.ToString
-                n1 = NudDays.Value.ToString
+                hodin_tydne = NudHours.Value.ToString
+                dni_tydne = NudDays.Value.ToString
 
             Else
-                n4 = ""
-                n1 = ""
+                hodin_tydne = ""
+                dni_tydne = ""
 
             End If
 
 
             ' Zero income is sent as an empty ear attribute instead of "0".
             If Not (NudPrijem.Value = 0) Then
-                n13 = NudPrijem.Value
+                prijem = NudPrijem.Value
 
             Else
 
-                n13 = ""
+                prijem = ""
 
             End If
 
@@ -455,12 +454,12 @@ Partial Public Class PKNP
                          <client bno=<%= TxtRC1.Text.Replace(" ", "") %>>
                              <name sur=<%= TxtPrijmeni1.Text %> ona=<%= dalsi_prijmeni %> fir=<%= TxtJmeno1.Text %> tit=<%= Titul %>></name>
                              <birth dat=<%= DtpNarozeni.Value.ToString("yyyy-MM-dd") %> nam=<%= TxtRodnePrijmeni2.Text %> cit=<%= CmbMNarozeni.Text %>></birth>
-                             <stat mal=<%= TxtPohlavi.Text %> sta=<%= TxtRodStav2.Text %> cnt=<%= n3 %> chl=<%= PocetDeti %>></stat>
-                             <adr str=<%= TxtUlice2.Text %> num=<%= TxtCP2.Text %> pnu=<%= TxtPSC2.Text %> cit=<%= CmbMesto.Text %> cnt=<%= n8 %>></adr>
+                             <stat mal=<%= TxtPohlavi.Text %> sta=<%= TxtRodStav2.Text %> cnt=<%= stat_obcanstvi %> chl=<%= PocetDeti %>></stat>
+                             <adr str=<%= TxtUlice2.Text %> num=<%= TxtCP2.Text %> pnu=<%= TxtPSC2.Text %> cit=<%= CmbMesto.Text %> cnt=<%= stat_bydliste %>></adr>
                              <fdr str=<%= ul1 %> num=<%= cp %> pnu=<%= psc4 %> cit=<%= cit %>></fdr>
                          </client>
-                         <comp vs=<%= TxtVariabilniSymbol4.Text %> id=<%= TxtIC4.Text %> cni=<%= n6 %> nam=<%= TxtNazev.Text %> str=<%= TxtUlice4.Text %> num=<%= TxtCp4.Text %> pnu=<%= TxtPSC4.Text %> cit=<%= CmbMesto3.Text %> cnt=<%= n7 %>/>
-                         <job fro=<%= DtmVstupDoZ.Value.ToString("yyyy-MM-dd") %> to=<%= Nothing %> rel=<%= TxtDruhCinnosti4.Text %> per=<%= n12 %> tim=<%= n4 %> day=<%= n1 %> ear=<%= n13 %>></job>
+                         <comp vs=<%= TxtVariabilniSymbol4.Text %> id=<%= TxtIC4.Text %> cni=<%= stat_ic %> nam=<%= TxtNazev.Text %> str=<%= TxtUlice4.Text %> num=<%= TxtCp4.Text %> pnu=<%= TxtPSC4.Text %> cit=<%= CmbMesto3.Text %> cnt=<%= stat_zamestnavatele %>/>
+                         <job fro=<%= DtmVstupDoZ.Value.ToString("yyyy-MM-dd") %> to=<%= Nothing %> rel=<%= TxtDruhCinnosti4.Text %> per=<%= stat_cinnosti %> tim=<%= hodin_tydne %> day=<%= dni_tydne %> ear=<%= prijem %>></job>
                          <forin nam=<%= nazev_poj %> str=<%= u2 %> num=<%= cp1 %> pnu=<%= psc3 %> cit=<%= cit3 %> cnt=<%= poj_stat %> id=<%= cis_pojist %>></forin>
                          <pens typ=<%= TxtDruhDuchodu.Text %> tak=<%= Datum_od %>></pens>
                      </employee>
@@ -473,7 +472,7 @@ Partial Public Class PKNP
             Dim spravce As New CAPICOM.Store
             Dim podepsano As New CAPICOM.SignedData
             Dim podepisujiciOsobaStat As New CAPICOM.Signer
-            Dim podepisujiciOsobaClient As New CAPICOM.Signer
+            Dim prijemce As New CAPICOM.Signer
             Dim serial As String = Label1.Text
             Dim serialserver As String = Label2.Text
             ' The current user's personal store is opened read-only, so no certificate is added or
@@ -488,7 +487,7 @@ Partial Public Class PKNP
                 If certikat.SerialNumber = serial Then
                     podepisujiciOsobaStat.Certificate = certikat
                 ElseIf certikat.SerialNumber = serialserver Then
-                    podepisujiciOsobaClient.Certificate = certikat
+                    prijemce.Certificate = certikat
                 End If
             Next
 
@@ -504,7 +503,7 @@ Partial Public Class PKNP
             prijemcoveSprav.Algorithm.KeyLength = CAPICOM.CAPICOM_ENCRYPTION_KEY_LENGTH.CAPICOM_ENCRYPTION_KEY_LENGTH_MAXIMUM
             prijemcoveSprav.Algorithm.Name = CAPICOM.CAPICOM_ENCRYPTION_ALGORITHM.CAPICOM_ENCRYPTION_ALGORITHM_3DES
             prijemcoveSprav.Content = el.ToString
-            prijemcoveSprav.Recipients.Add(podepisujiciOsobaClient.Certificate)
+            prijemcoveSprav.Recipients.Add(prijemce.Certificate)
 
             ' The Base64 output goes straight into the inner Body element below.
             Dim spravaEncrypt As String = prijemcoveSprav.Encrypt(CAPICOM.CAPICOM_ENCODING_TYPE.CAPICOM_ENCODE_BASE64)
