@@ -15,8 +15,15 @@ make() {  # name, subject
       -in "$1.crt" -inkey "$1.key" -out "$1.pfx" -passout pass:
   fi
 }
-make user "/CN=Jan Novák/O=Strojírny Brno a.s."
+# Mono's store leaves the key off some certificates it imports; such a user certificate is made
+# again, so that the store holds it with its key.
+for attempt in 1 2 3 4 5; do
+  make user "/CN=Jan Novák/O=Strojírny Brno a.s."
+  certmgr -add -c -p "" My user.pfx >/dev/null
+  serial=$(openssl x509 -in user.crt -noout -serial | cut -d= -f2)
+  csharp -e "var s = new System.Security.Cryptography.X509Certificates.X509Store(\"My\"); s.Open(0); foreach (var c in s.Certificates) if (c.SerialNumber == \"$serial\" && c.HasPrivateKey) print(\"key\");" | grep -q key && break
+  rm -f user.key user.crt user.pfx
+done
 make gateway "/CN=ČSSZ podatelna/O=Česká správa sociálního zabezpečení"
-certmgr -add -c -p "" My user.pfx >/dev/null
 certmgr -add -c My gateway.crt >/dev/null
 echo "Certificates in $(pwd); user and gateway are in the store My."
