@@ -259,4 +259,22 @@ Public Class DatabaseTests
         Assert.Equal("Vyplňte tato prázdná pole: |ulice| ", Ui.Answer(DialogResult.OK))
         Assert.Equal(Color.Yellow, Ui.Run(Function() form.TxtUlice4.BackColor))
     End Sub
+
+    <Fact>
+    Public Sub TheInsurerListClosesOnlyWhenAnInsurerIsPicked()
+        Dim form As PKNP = OpenPknp()
+        Dim list As In_company = Ui.Run(Function()
+                                            MyProject.Forms.In_company.Show()
+                                            Return MyProject.Forms.In_company
+                                        End Function)
+        Dim click = Sub(column As Integer, row As Integer) GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.DataGridView1, {New DataGridViewCellEventArgs(column, row)})
+        Ui.Run(Sub()
+                   click(0, 0)
+                   Assert.True(list.Visible)
+                   click(7, 0)
+                   Assert.False(list.Visible)
+                   Assert.Equal(CheckState.Checked, form.Chcbpojistovna.CheckState)
+                   Assert.Equal("Všeobecná zdravotná poisťovňa", form.TxtNazev6.Text)
+               End Sub)
+    End Sub
 End Class

@@ -62,7 +62,7 @@ Partial Class In_company
         Me.DataGridView1.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Nazev, Me.ID, Me.Ulice, Me.Cp, Me.Meste, Me.PSC, Me.Stat, Me.Vybrat})
-        Me.DataGridView1.DataSource = Me.BradeDex
+        Me.DataGridView1.DataSource = Me.InsuranceCompanyBindingSource
         Me.DataGridView1.Location = New System.Drawing.Point(0, 25)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.ScrollBars = System.Windows.Forms.ScrollBars.Horizontal

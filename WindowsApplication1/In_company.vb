@@ -32,10 +32,9 @@ Public Class In_company
             Dim id_company_in As Integer = senderGrid.Rows(e.RowIndex).Cells(1).Value
             PKNP.Chcbpojistovna.CheckState = CheckState.Checked
             PKNP.TxtNazev6.Text = senderGrid.Rows(e.RowIndex).Cells(0).Value
+            Me.Close()
         End If
 
-        ' Runs on every cell click, so clicking any cell closes the dialog, even without a pick.
-        Me.Close()
 
     End Sub
 
