@@ -84,18 +84,20 @@ Friend NotInheritable Class Ui
     Public Shared Function Answer(ByVal result As DialogResult) As String
         Dim watch As Stopwatch = Stopwatch.StartNew()
         While watch.Elapsed.TotalSeconds < 20
+            Dim box As Form = Nothing
             Dim text As String = Run(Function()
                                          For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                              If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                                                  Dim message As String = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
                                                  f.DialogResult = result
+                                                 box = f
                                                  Return message
                                              End If
                                          Next
                                          Return Nothing
                                      End Function)
             If text IsNot Nothing Then
-                Settle()
+                WaitForLoops({box})
                 Return text
             End If
             Thread.Sleep(50)
@@ -115,12 +117,31 @@ Friend NotInheritable Class Ui
         End Get
     End Property
 
+    ''' <summary>
+    ''' Waits until the modal loop of each dialog has returned, so that the next step runs after the
+    ''' code that showed it and not nested inside the loop.
+    ''' </summary>
+    Private Shared Sub WaitForLoops(ByVal dialogs As IEnumerable(Of Form))
+        For i As Integer = 1 To 100
+            If Not Run(Function() dialogs.Any(Function(f) f.Modal)) Then Exit For
+            Thread.Sleep(50)
+        Next
+        Settle()
+    End Sub
+
     ''' <summary>Closes every form the program opened, so the next test starts afresh.</summary>
     Public Shared Sub CloseAll()
+        Dim dialogs As List(Of Form) = Run(Function()
+                                               Dim modal As List(Of Form) = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                   If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close()
+                                               Next
+                                               Return modal
+                                           End Function)
+        ' Mono's modal loop never ends once its form is disposed, so the default instances go
+        ' only after every dialog's loop has returned.
+        WaitForLoops(dialogs)
         Run(Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close()
-                Next
                 MyProject.Forms.PKNP = Nothing
                 MyProject.Forms.Add_city = Nothing
                 MyProject.Forms.Add_state = Nothing
