@@ -126,7 +126,6 @@ Friend NotInheritable Class Ui
             If Not Run(Function() dialogs.Any(Function(f) f.Modal)) Then Exit For
             Thread.Sleep(50)
         Next
-        Settle()
     End Sub
 
     ''' <summary>Closes every form the program opened, so the next test starts afresh.</summary>

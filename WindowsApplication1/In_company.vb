@@ -35,7 +35,6 @@ Public Class In_company
             Me.Close()
         End If
 
-
     End Sub
 
     Private Sub FillByToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
